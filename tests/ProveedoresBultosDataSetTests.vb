@@ -34,7 +34,7 @@ Public Class ProveedoresBultosDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J1_RowsAddedBothWaysComeBackInOrder()
+    Public Sub RowsAddedBothWaysComeBackInOrder()
         Dim table = WithBultos(New ProveedoresBultosDataSet().ProveedoresBultos)
         Assert.Equal(2, table.Count)
         Dim first = table(0)
@@ -51,7 +51,7 @@ Public Class ProveedoresBultosDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J2_FindsByIdAndKeepsKeysValid()
+    Public Sub FindsByIdAndKeepsKeysValid()
         Dim table = WithBultos(New ProveedoresBultosDataSet().ProveedoresBultos)
         Assert.Same(table(1), table.FindById(G(6)))
         Assert.Null(table.FindById(G(9)))
@@ -67,7 +67,7 @@ Public Class ProveedoresBultosDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J3_ChangesAndRemovalsAreReadBackAndRaiseTypedEvents()
+    Public Sub ChangesAndRemovalsAreReadBackAndRaiseTypedEvents()
         Dim table = WithBultos(New ProveedoresBultosDataSet().ProveedoresBultos)
         Dim row = table(0)
         Dim log As New List(Of String)
@@ -85,7 +85,7 @@ Public Class ProveedoresBultosDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J4_EmptyFieldsReportNullAndRefuseTypedReads()
+    Public Sub EmptyFieldsReportNullAndRefuseTypedReads()
         Dim row = WithBultos(New ProveedoresBultosDataSet().ProveedoresBultos)(0)
         For Each name In NullableColumns
             Assert.False(CBool(CallByName(row, "Is" & name & "Null", CallType.Method)))
@@ -98,7 +98,7 @@ Public Class ProveedoresBultosDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J5_ClonesAndCopiesKeepTheTypedClasses()
+    Public Sub ClonesAndCopiesKeepTheTypedClasses()
         Dim ds As New ProveedoresBultosDataSet()
         WithBultos(ds.ProveedoresBultos)
         Dim clone = Assert.IsType(Of ProveedoresBultosDataSet)(ds.Clone())
@@ -113,7 +113,7 @@ Public Class ProveedoresBultosDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J6_XmlRoundTripsKeepTheRows()
+    Public Sub XmlRoundTripsKeepTheRows()
         Dim ds As New ProveedoresBultosDataSet()
         WithBultos(ds.ProveedoresBultos)
         Dim text As New StringWriter()
@@ -138,7 +138,7 @@ Public Class ProveedoresBultosDataSetTests
     End Function
 
     <Fact>
-    Public Sub J7_BinaryFormatterRoundTripsInBothRemotingFormats()
+    Public Sub BinaryFormatterRoundTripsInBothRemotingFormats()
         Dim ds As New ProveedoresBultosDataSet()
         WithBultos(ds.ProveedoresBultos)
         For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
