@@ -10,17 +10,17 @@ Public Class ProveedoresBultosDataSetTests
     Private Shared ReadOnly NullableColumns As String() = {"Fecha", "TransporteId", "Cantidad", "Estado", "Peso", "OperadorAltaId",
         "SucursalAltaId", "FechaAlta", "FechaModificacion", "OperadorModificacionId", "SucursalModificacionId"}
 
-    Private Shared Function G(n As Integer) As Guid
+    Private Shared Function GuidOf(n As Integer) As Guid
         Return New Guid(n, 0, 0, New Byte(7) {})
     End Function
 
-    ' Two bultos: G(1) with all 13 values, then G(6) with only Id, ProveedorId and Cantidad.
+    ' Two bultos: GuidOf(1) with all 13 values, then GuidOf(6) with only Id, ProveedorId and Cantidad.
     Private Shared Function WithBultos(table As ProveedoresBultosTable) As ProveedoresBultosTable
-        table.AddProveedoresBultosRow(G(1), G(2), #2026-12-01 08:30#, G(3), 3, 1, 12.5F, G(4), 7,
-                                      #2026-12-01 09:00#, #2026-12-02 10:15#, G(5), 8)
+        table.AddProveedoresBultosRow(GuidOf(1), GuidOf(2), #2026-12-01 08:30#, GuidOf(3), 3, 1, 12.5F, GuidOf(4), 7,
+                                      #2026-12-01 09:00#, #2026-12-02 10:15#, GuidOf(5), 8)
         Dim row = table.NewProveedoresBultosRow()
-        row.Id = G(6)
-        row.ProveedorId = G(2)
+        row.Id = GuidOf(6)
+        row.ProveedorId = GuidOf(2)
         row.Cantidad = 2
         table.AddProveedoresBultosRow(row)
         Return table
@@ -38,7 +38,7 @@ Public Class ProveedoresBultosDataSetTests
         Dim table = WithBultos(New ProveedoresBultosDataSet().ProveedoresBultos)
         Assert.Equal(2, table.Count)
         Dim first = table(0)
-        Assert.Equal({G(1), G(2), G(3), G(4), G(5)}, {first.Id, first.ProveedorId, first.TransporteId, first.OperadorAltaId, first.OperadorModificacionId})
+        Assert.Equal({GuidOf(1), GuidOf(2), GuidOf(3), GuidOf(4), GuidOf(5)}, {first.Id, first.ProveedorId, first.TransporteId, first.OperadorAltaId, first.OperadorModificacionId})
         Assert.Equal({#2026-12-01 08:30#, #2026-12-01 09:00#, #2026-12-02 10:15#}, {first.Fecha, first.FechaAlta, first.FechaModificacion})
         Assert.Equal({3, 1, 7, 8}, {CInt(first.Cantidad), first.Estado, first.SucursalAltaId, first.SucursalModificacionId})
         Assert.Equal(12.5F, first.Peso)
@@ -46,22 +46,22 @@ Public Class ProveedoresBultosDataSetTests
         For Each row As ProveedoresBultosDataSet.ProveedoresBultosRow In table
             ids.Add(row.Id)
         Next
-        Assert.Equal({G(1), G(6)}, ids)
+        Assert.Equal({GuidOf(1), GuidOf(6)}, ids)
         Assert.Equal(2S, table(1).Cantidad)
     End Sub
 
     <Fact>
     Public Sub FindsByIdAndKeepsKeysValid()
         Dim table = WithBultos(New ProveedoresBultosDataSet().ProveedoresBultos)
-        Assert.Same(table(1), table.FindById(G(6)))
-        Assert.Null(table.FindById(G(9)))
+        Assert.Same(table(1), table.FindById(GuidOf(6)))
+        Assert.Null(table.FindById(GuidOf(9)))
 
         Dim duplicate = table.NewProveedoresBultosRow()
-        duplicate.Id = G(1)
-        duplicate.ProveedorId = G(2)
+        duplicate.Id = GuidOf(1)
+        duplicate.ProveedorId = GuidOf(2)
         Assert.Throws(Of ConstraintException)(Sub() table.AddProveedoresBultosRow(duplicate))
         Dim withoutProveedor = table.NewProveedoresBultosRow()
-        withoutProveedor.Id = G(9)
+        withoutProveedor.Id = GuidOf(9)
         Assert.Throws(Of NoNullAllowedException)(Sub() table.AddProveedoresBultosRow(withoutProveedor))
         Assert.Equal(2, table.Count)
     End Sub
@@ -77,9 +77,9 @@ Public Class ProveedoresBultosDataSetTests
         AddHandler table.ProveedoresBultosRowDeleted, Sub(s, e) log.Add($"Deleted {e.Action} {e.Row Is row}")
 
         row.Estado = 5
-        Assert.Equal(5, table.FindById(G(1)).Estado)
+        Assert.Equal(5, table.FindById(GuidOf(1)).Estado)
         table.RemoveProveedoresBultosRow(row)
-        Assert.Null(table.FindById(G(1)))
+        Assert.Null(table.FindById(GuidOf(1)))
         Assert.Equal(1, table.Count)
         Assert.Equal({"Changing Change True", "Changed Change True", "Deleting Delete True", "Deleted Delete True"}, log)
     End Sub
@@ -94,7 +94,7 @@ Public Class ProveedoresBultosDataSetTests
             Dim ex = Assert.Throws(Of StrongTypingException)(Function() CallByName(row, name, CallType.Get))
             Assert.Contains($"column '{name}'", ex.Message)
         Next
-        Assert.Equal(G(1), row.Id)
+        Assert.Equal(GuidOf(1), row.Id)
     End Sub
 
     <Fact>
@@ -109,7 +109,7 @@ Public Class ProveedoresBultosDataSetTests
         Assert.Same(tableClone.Columns("SucursalModificacionId"), tableClone.SucursalModificacionIdColumn)
         Dim copy = Assert.IsType(Of ProveedoresBultosDataSet)(ds.Copy())
         AssertSameRows(ds.ProveedoresBultos, copy.ProveedoresBultos)
-        Assert.Equal(12.5F, copy.ProveedoresBultos.FindById(G(1)).Peso)
+        Assert.Equal(12.5F, copy.ProveedoresBultos.FindById(GuidOf(1)).Peso)
     End Sub
 
     <Fact>
