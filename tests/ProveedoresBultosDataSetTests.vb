@@ -142,8 +142,8 @@ Public Class ProveedoresBultosDataSetTests
         Dim ds As New ProveedoresBultosDataSet()
         WithBultos(ds.ProveedoresBultos)
         For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
+            ds.SchemaSerializationMode = mode
             For Each remotingFormat In {SerializationFormat.Xml, SerializationFormat.Binary}
-                ds.SchemaSerializationMode = mode
                 ds.RemotingFormat = remotingFormat
                 Dim stream As New MemoryStream()
                 Dim formatter As New BinaryFormatter()
